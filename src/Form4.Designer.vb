@@ -288,6 +288,7 @@ Partial Class Form4
         '
         'Table1DataGridView
         '
+        Me.Table1DataGridView.AllowUserToAddRows = False
         Me.Table1DataGridView.AutoGenerateColumns = False
         Me.Table1DataGridView.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.Table1DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

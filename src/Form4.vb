@@ -3,7 +3,8 @@ Public Class Form4
     Private Sub Table1BindingNavigatorSaveItem_Click(sender As System.Object, e As System.EventArgs) Handles Table1BindingNavigatorSaveItem.Click
         ' Validate and EndEdit push pending text box and grid edits into the row first; without
         ' them the edit in progress is not saved.
-        Me.Validate()
+        Me.ValidateChildren()
+        Me.Table1DataGridView.EndEdit()
         Me.Table1BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.LeavingDataSet)
 
@@ -37,6 +38,13 @@ Public Class Form4
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs)
         Me.Hide()
         Form2.Show()
+    End Sub
+
+    Private Sub Table1BindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles Table1BindingSource.ListChanged
+        ' Mono stays on the current record when a row is added; go to the new blank one, as .NET does.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Table1BindingSource(e.NewIndex), DataRowView).IsNew Then
+            Table1BindingSource.Position = e.NewIndex
+        End If
     End Sub
 
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click

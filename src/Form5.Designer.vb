@@ -188,6 +188,7 @@ Partial Class Form5
         '
         'Table1DataGridView
         '
+        Me.Table1DataGridView.AllowUserToAddRows = False
         Me.Table1DataGridView.AutoGenerateColumns = False
         Me.Table1DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Table1DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5})
