@@ -40,6 +40,13 @@ Public Class Form4
         Form2.Show()
     End Sub
 
+    Private Sub BindingNavigatorPositionItem_KeyDown(sender As Object, e As KeyEventArgs) Handles BindingNavigatorPositionItem.KeyDown
+        ' Mono's navigator does not read its position box; go to the record whose number is typed there.
+        If e.KeyCode = Keys.Enter AndAlso IsNumeric(BindingNavigatorPositionItem.Text) Then
+            Table1BindingSource.Position = CInt(BindingNavigatorPositionItem.Text) - 1
+        End If
+    End Sub
+
     Private Sub Table1BindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles Table1BindingSource.ListChanged
         ' Mono stays on the current record when a row is added; go to the new blank one, as .NET does.
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Table1BindingSource(e.NewIndex), DataRowView).IsNew Then

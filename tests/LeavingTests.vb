@@ -28,6 +28,9 @@ Public Class LeavingTests
                             seen.Add(form.NameTextBox.Text & " " & form.BindingNavigatorPositionItem.Text & " " & form.BindingNavigatorCountItem.Text)
                         Next
                         Assert.Equal({"Ravi 2 of 3", "Neha 3 of 3", "Ravi 2 of 3", "Asha 1 of 3"}, seen)
+                        form.BindingNavigatorPositionItem.Text = "3"
+                        form.BindingNavigatorPositionItem.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.BindingNavigatorPositionItem, {New KeyEventArgs(Keys.Enter)})
+                        Assert.Equal("Neha", form.NameTextBox.Text)
                     End Sub)
     End Sub
 
