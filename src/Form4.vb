@@ -26,7 +26,7 @@ Public Class Form4
             Table1BindingSource.EndEdit()
             Table1TableAdapter.Update(LeavingDataSet.Table1)
         Catch ex As Exception
-            MessageBox.Show("Error occured")
+            MessageBox.Show("Error occured" & vbCrLf & ex.Message)
         End Try
     End Sub
 

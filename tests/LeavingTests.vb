@@ -57,7 +57,7 @@ Public Class LeavingTests
                         Press(form.Button1)
                         Type(form.IDTextBox, "1")
                         Type(form.NameTextBox, "Ravi")
-                        Assert.Equal({"Error occured"}, Press(form.Button2))
+                        Assert.Equal({"Error occured" & vbCrLf & "Column 'ID' is constrained to be unique.  Value '1' is already present."}, Press(form.Button2))
                         Assert.Equal({"1|Asha|Mother of Asha|Cast Asha"}, Rows("leaving.db", All))
                         Assert.True(form.Visible)
                     End Sub)
